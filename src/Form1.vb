@@ -11,10 +11,12 @@ Public Class Form1
         ' Add the control to the ToolBar. The third line makes the 
         ' ToolStrip behave like docked at top.
         printPreviewDialog1.Controls.Add(ts)
-        ' The toolstrip takes the size of the dialog's control at index 1. That control is hidden
-        ' further down, so the toolstrip stands in its place.
-        ts.Width = printPreviewDialog1.Controls(1).Width
-        ts.Height = printPreviewDialog1.Controls(1).Height
+        ' The toolstrip takes the size of the dialog's own toolbar (index 1 on .NET Framework, 0
+        ' under Mono, beside the PrintPreviewControl). That toolbar is hidden further down, so the
+        ' toolstrip stands in its place.
+        Dim bar As Control = printPreviewDialog1.Controls(If(TypeOf printPreviewDialog1.Controls(0) Is PrintPreviewControl, 1, 0))
+        ts.Width = bar.Width
+        ts.Height = bar.Height
         ts.Top = 0
         ts.Left = 0
         ts.Visible = True
@@ -32,7 +34,7 @@ Public Class Form1
        Size(400, 600)
         printPreviewDialog1.UseAntiAlias = True
         printPreviewDialog1.WindowState = FormWindowState.Maximized
-        printPreviewDialog1.Controls(1).Visible = False
+        bar.Visible = False
         ' Call the ShowDialog method. This will trigger the document's 
         ' PrintPage event.
         printPreviewDialog1.ShowDialog()
@@ -103,7 +105,13 @@ Public Class Form1
     End Sub
 
     Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
-        ColorDialog1.ShowDialog()
+        Dim fill As Color = ColorDialog1.Color
+        If ColorDialog1.ShowDialog() <> Windows.Forms.DialogResult.OK Then
+            ' Cancel keeps the fill. Mono's dialog holds a colour picked in it even then, and takes a
+            ' colour back only when it differs from the one it last took: Empty makes that black.
+            ColorDialog1.Color = Color.Empty
+            ColorDialog1.Color = fill
+        End If
         Button1.Select()
         DrawImg()
     End Sub
@@ -112,6 +120,8 @@ Public Class Form1
         If PrintDialog1.ShowDialog = Windows.Forms.DialogResult.OK Then
             ' Printing uses the printer picked in the dialog.
             printDocument1.PrinterSettings = PrintDialog1.PrinterSettings
+            ' Mono's preview leaves its own controller on the document: print to the printer instead.
+            printDocument1.PrintController = New StandardPrintController()
             printDocument1.Print()
         End If
     End Sub
