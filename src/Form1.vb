@@ -87,8 +87,11 @@ Public Class Form1
         Dim rectF1 As New RectangleF(30, 140, 280, 100)
         g.DrawString(ComboBox2.Text, f2, Brushes.Black, rectF1, format)
         g.DrawString(TextBox1.Text, f3, Brushes.Black, 170, 260, format)
+        g.Dispose() : b.Dispose() : f1.Dispose() : f2.Dispose() : f3.Dispose() : format.Dispose()
 
+        Dim old As Image = Me.BackgroundImage
         Me.BackgroundImage() = bm
+        If old IsNot Nothing Then old.Dispose()
     End Sub
 
     Private Sub printDocument1_PrintPage(sender As Object, e As PrintPageEventArgs) Handles printDocument1.PrintPage
