@@ -90,7 +90,7 @@ Public Class Form1
         g.Dispose() : b.Dispose() : f1.Dispose() : f2.Dispose() : f3.Dispose() : format.Dispose()
 
         Dim old As Image = Me.BackgroundImage
-        Me.BackgroundImage() = bm
+        Me.BackgroundImage = bm
         If old IsNot Nothing Then old.Dispose()
     End Sub
 
