@@ -119,7 +119,7 @@ Public Class Form1
         DrawImg()
     End Sub
 
-    Private Sub ПечатьToolStripButton_Click(sender As Object, e As EventArgs) Handles ПечатьToolStripButton.MouseDown
+    Private Sub ПечатьToolStripButton_MouseDown(sender As Object, e As EventArgs) Handles ПечатьToolStripButton.MouseDown
         If PrintDialog1.ShowDialog = Windows.Forms.DialogResult.OK Then
             ' Printing uses the printer picked in the dialog.
             printDocument1.PrinterSettings = PrintDialog1.PrinterSettings
